@@ -35,6 +35,7 @@ Public Class frmTimeSheetSample2
     End Sub
 
     Function ValidateData() As Boolean
+        ts.Messages = String.Empty
         Dim dclHours As Decimal = 0
         ' Index 0 is never copied, so choosing the first entry leaves ts.Resource with its earlier
         ' value.
