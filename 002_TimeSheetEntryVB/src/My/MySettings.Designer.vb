@@ -41,3 +41,17 @@ Namespace My
         End Property
     End Class
 End Namespace
+
+Namespace My
+    ''' <summary>
+    ''' My.Settings: the settings of this program.
+    ''' </summary>
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module MySettingsProperty
+        Friend ReadOnly Property Settings() As MySettings
+            Get
+                Return MySettings.Default
+            End Get
+        End Property
+    End Module
+End Namespace
