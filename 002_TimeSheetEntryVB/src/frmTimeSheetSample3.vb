@@ -3,7 +3,7 @@ Public Class frmTimeSheetSample3
 
     Private ts As New TimeSheetComponentsVB.TimeSheetSample3
 
-    Private Sub frmTimeSheetSample2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmTimeSheetSample3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ResourcesLoad()
         CustomersLoad()
     End Sub
